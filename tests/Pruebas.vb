@@ -15,16 +15,12 @@ Public Class Pruebas
         Environment.SetEnvironmentVariable("MONO_EVENTLOG_TYPE", "local:" & eventos)
     End Sub
 
-    Private Shared Function Control(ByVal form As Form, ByVal nombre As String) As Control
-        Return form.Controls(nombre)
-    End Function
-
     <Fact>
     Public Sub AceptarGuardaLoQueElServicioLee()
         Dim main As New formMain()
         main.Show()
         main.cambiaLetrade(0, "E:", "Dispositivo 2 Volume{1234}")
-        CType(Control(main, "btnAceptar"), Button).PerformClick()
+        CType(main.Controls("btnAceptar"), Button).PerformClick()
 
         Dim servicio As New Service1()
         Assert.Equal(0, servicio.CompruebaRegistro())
@@ -47,7 +43,7 @@ Public Class Pruebas
     Public Sub AyudaMuestraLaVersion()
         Dim main As New formMain()
         Dim ayuda As New formAyuda(main)
-        Assert.Equal("IFS Mounter V. " & main.version, Control(ayuda, "lblTitulo").Text)
+        Assert.Equal("IFS Mounter V. " & main.version, ayuda.Controls("lblTitulo").Text)
     End Sub
 
     <Fact>
@@ -56,12 +52,12 @@ Public Class Pruebas
         main.Show()
         Dim comprobar As New FormComprobar(main, 0)
         comprobar.Show()
-        Dim letras As ComboBox = CType(Control(comprobar, "dspLetra"), ComboBox)
+        Dim letras As ComboBox = CType(comprobar.Controls("dspLetra"), ComboBox)
         Assert.Equal(New Object() {"C:", "E:"}, letras.Items.Cast(Of Object)().ToArray())
 
         letras.SelectedItem = "E:"
-        CType(Control(comprobar, "Button1"), Button).PerformClick()
-        Assert.Equal("Dispositivo 2 Volume{0e0e0e0e-0000-0000-0000-000000000002}", Control(main, "txtVolumen").Text)
+        CType(comprobar.Controls("Button1"), Button).PerformClick()
+        Assert.Equal("Dispositivo 2 Volume{0e0e0e0e-0000-0000-0000-000000000002}", main.Controls("txtVolumen").Text)
         main.Close()
     End Sub
 
