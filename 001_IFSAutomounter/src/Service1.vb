@@ -78,6 +78,7 @@ Public Class Service1
         ' Only the key's existence is checked; a missing value still returns 0.
         Unidad = miRegistro.GetValue("Letra")
         Volumen = miRegistro.GetValue("Volume")
+        miRegistro.Close()
         Return 0
     End Function
 
@@ -97,6 +98,7 @@ Public Class Service1
         ' Start does not wait for mountvol, so the next entry only says it was launched, not that
         ' mounting worked.
         proceso.Start()
+        proceso.Dispose()
         EventLog.WriteEntry("Deberia haber ejecutado.")
 
     End Sub

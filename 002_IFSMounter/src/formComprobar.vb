@@ -42,6 +42,8 @@ Public Class FormComprobar
         p.Start()
 
         Dim todo As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        p.Dispose()
         Dim uid As String = "\?\\Volume{"
         Dim listaUID() As String = todo.Split(uid)
         Dim rta As String
