@@ -84,13 +84,11 @@ Public Class Service1
 
     Sub exec()
         Dim proceso As New Process
-        Dim filename As String
-        filename = Environ("systemroot") + "\System32\mountvol.exe"
         ' The arguments must read "drive\ \\?\volume\", so Letra holds a drive such as "E:" and
         ' Volume holds the name without the "\\?\" prefix or trailing backslash. "E:" and
         ' "Volume{x}" give "E:\ \\?\Volume{x}\".
         proceso.StartInfo.Arguments = Unidad + "\ \\?\" + Volumen + "\"
-        proceso.StartInfo.FileName = filename
+        proceso.StartInfo.FileName = Environ("systemroot") + "\System32\mountvol.exe"
         ' CreateNoWindow only takes effect when UseShellExecute is False.
         proceso.StartInfo.UseShellExecute = False
         proceso.StartInfo.ErrorDialog = False

@@ -3,9 +3,7 @@ Public Module Main
     Sub Main(ByVal args() As String)
 
         ' Run blocks until this form closes; the program then ends.
-        Dim papi As New formMain()
-
-        System.Windows.Forms.Application.Run(papi)
+        System.Windows.Forms.Application.Run(New formMain())
     End Sub
 
 End Module
